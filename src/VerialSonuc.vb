@@ -1,0 +1,3 @@
+Public Class VerialSonuc
+
+End Class
