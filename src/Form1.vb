@@ -75,8 +75,8 @@ Public Class Form1
         TextBox1.Text += dosya_adi & " dosyası kopyalanıyor" & vbCrLf
         If File.Exists(dosya_adi) Then
             ' The combo box items end in "\", so a typed folder must too, or the file name is
-            ' joined without a separator.
-            secilenDurum = terminal.copyFileToPDA(dosya_adi, ComboBox1.Text & dosya_adi)
+            ' joined without a separator. Substring(3) drops the drive, as for the .sdf below.
+            secilenDurum = terminal.copyFileToPDA(dosya_adi, ComboBox1.Text & dosya_adi.Substring(3))
             TextBox1.Text += IIf(secilenDurum, dosya_adi & " kopyalandı", dosya_adi & " kopyalanamadı") + vbCrLf
         Else
             TextBox1.Text += dosya_adi & " dosyası bulunamadı" & vbCrLf

@@ -18,7 +18,7 @@ Public Class rapi
 
     Private Declare Function CeRapiInit Lib "rapi.dll" () As Integer
     Private Declare Function CeRapiUninit Lib "rapi.dll" () As Integer
-    Private Declare Unicode Function CeCreateFile Lib "rapi.dll" (ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByVal lpSecurityAttributes As IntPtr, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As IntPtr) As IntPtr
+    Private Declare Unicode Function CeCreateFile Lib "rapi.dll" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPWStr)> ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByVal lpSecurityAttributes As IntPtr, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As IntPtr) As IntPtr
     Private Declare Function CeWriteFile Lib "rapi.dll" (ByVal hFile As IntPtr, ByVal lpBuffer() As Byte, ByVal nNumberOfBytesToWrite As Integer, ByRef lpNumberOfBytesWritten As Integer, ByVal lpOverlapped As IntPtr) As Boolean
     Private Declare Function CeCloseHandle Lib "rapi.dll" (ByVal hObject As IntPtr) As Boolean
 

@@ -1,8 +1,6 @@
 Imports System.IO
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' What every test starts from: a new working folder (where the settings file c:\pssv461.dll
 ''' lands) and the module's settings at their defaults, as at a new start of the program.
