@@ -56,4 +56,36 @@ Public Class AyarlarTests
         Assert.True(x_onlineCalis)
         Assert.Equal("127.0.0.1,1433", x_sunucu)
     End Sub
+
+    <Fact>
+    Sub BoxesEnableTheirFieldsSdTogglesAndIptalClosesUnsaved()
+        Ortam.YeniKlasor()
+        dosya_oku()
+        Dim once As String = File.ReadAllText("c:\pssv461.dll")
+        Using f As New sayim_ayar
+            f.Show()
+            f.TextBox14.Text = "00000"
+            f.Button4.PerformClick()
+            f.TabControl1.SelectedTab = f.TabPage3
+            f.TextBox13.Text = "data.sdf"
+            f.sd.PerformClick()
+            Assert.Equal("storage card\data.sdf", f.TextBox13.Text)
+            f.sd.PerformClick()
+            Assert.Equal("data.sdf", f.TextBox13.Text)
+
+            f.cmbUzOnemliGiris.SelectedIndex = 1
+            Assert.False(f.txtBarkodBas.Enabled)
+            Assert.False(f.txtMiktarHaneGiris.Enabled)
+            f.cmbUzOnemliGiris.SelectedIndex = 0
+            Assert.True(f.txtBarkodBas.Enabled)
+            f.chkMiktar.CheckState = CheckState.Unchecked
+            Assert.False(f.txtMiktarHaneCikis.Enabled)
+            Assert.True(f.txtHazirHaneCikis.Enabled)
+
+            f.Button2.PerformClick()
+            Assert.False(f.Visible)
+        End Using
+        Assert.Equal(once, File.ReadAllText("c:\pssv461.dll"))
+        Assert.Equal("c:\pssdatav4sql3.sdf", veri_yolu)
+    End Sub
 End Class
