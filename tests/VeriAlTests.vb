@@ -89,7 +89,7 @@ Public Class VeriAlTests
     End Sub
 
     <Fact>
-    Sub MissingInputFileIsRefused()
+    Sub MissingInputFileOrDatabaseFolderIsRefused()
         Ortam.YeniKlasor()
         Using f As New Form1, kutular As New Kutular()
             f.Show()
@@ -100,6 +100,9 @@ Public Class VeriAlTests
         Using kutular As New Kutular()
             Assert.False(veri_al("yok.txt", New Label))
             Assert.Equal("yok.txt dosyası bulunamadı...", kutular.Mesajlar.Last())
+            veri_yolu = "yok/stok.sdf"
+            Assert.False(veri_al("yok.txt", New Label))
+            Assert.StartsWith("Veri Tabanı yaratılamadı.", kutular.Mesajlar.Last())
         End Using
     End Sub
 
