@@ -24,13 +24,12 @@ Public Class Form1
                 End If
 
             Catch ex As Exception
-
+                Uyari.Visible = False
+                MsgBox("Veriler Alınamadı" & vbCrLf & ex.Message)
             End Try
         Else
-            ofd.ShowDialog()
-            ' The dialog result is not read; only File.Exists on FileName decides whether loading
-            ' goes on.
-            If File.Exists(ofd.FileName) Then
+            ' Cancel keeps the file name chosen before, so only OK goes on to loading.
+            If ofd.ShowDialog() = DialogResult.OK AndAlso File.Exists(ofd.FileName) Then
                 Dim durum As Boolean
                 Uyari.Visible = True
                 Uyari.BringToFront()
@@ -95,20 +94,20 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim oku As StreamReader = Nothing
+        Dim yaz As StreamWriter = Nothing
         Try
-            ofd.ShowDialog()
-            If ofd.FileName <> "" Then
-                sfd.ShowDialog()
-                If sfd.FileName <> "" Then
-                    Dim oku As New StreamReader(ofd.FileName)
-                    Dim yaz As New StreamWriter(sfd.FileName)
+            If ofd.ShowDialog() = DialogResult.OK Then
+                If sfd.ShowDialog() = DialogResult.OK Then
+                    oku = New StreamReader(ofd.FileName)
+                    yaz = New StreamWriter(sfd.FileName)
                     While Not oku.EndOfStream
                         Dim satir As String = oku.ReadLine
                         Dim wordarr() As String = satir.Split(";"c)
                         Dim okunanSatir As String = ""
                         ' Quantity is zero-padded to 14 digits, e.g. "37" becomes
                         ' "00000000000037". A line without ";" or with a non-numeric quantity
-                        ' throws and ends the conversion in the Catch below.
+                        ' throws and ends the conversion in the Catch below, keeping the lines before.
                         wordarr(1) = Long.Parse(wordarr(1)).ToString("00000000000000")
                         wordarr(0) = strHazirla(wordarr(0), 20, 0)
                         ' Format strings like {0:20} are ignored for String arguments, so the
@@ -118,12 +117,13 @@ Public Class Form1
                         yaz.WriteLine(okunanSatir)
                     End While
                     MessageBox.Show("İşlem Bitti")
-                    oku.Close()
-                    yaz.Close()
                 End If
             End If
         Catch ex As Exception
             MessageBox.Show("İşlem Sırasında bir hata ile karşılaşıldı." & vbLf & " Giriş dosya formatını kontrol ediniz... " & vbLf & " Alınan hata...:" & ex.Message)
+        Finally
+            If oku IsNot Nothing Then oku.Close()
+            If yaz IsNot Nothing Then yaz.Close()
         End Try
     End Sub
 End Class

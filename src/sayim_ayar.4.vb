@@ -10,13 +10,14 @@ Partial Public Class sayim_ayar
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If txtvbarkod.Text = "" Then
             MsgBox("Barkod zorunlu alandır")
+            Exit Sub
         End If
 
         Dim GuncelleAdap As SqlDataAdapter
         Dim GuncelleKomut As SqlCommand
         Dim GuncelleBaglanti As SqlConnection
         Dim baglanti As String
-        baglanti = "data source=" & txtvSunucu.Text & ";initial catalog=" & txtvtabani.Text & ";user ID=" & txtvkadi.Text & ";Password=" & txtvsifre.Text & ";"
+        baglanti = (New SqlConnectionStringBuilder With {.DataSource = txtvSunucu.Text, .InitialCatalog = txtvtabani.Text, .UserID = txtvkadi.Text, .Password = txtvsifre.Text}).ConnectionString
 
         Dim yenibak As Integer = 0
         Dim yenisor As String
@@ -62,7 +63,7 @@ Partial Public Class sayim_ayar
             GuncelleBaglanti.Close()
         End If
         ' No initial catalog here, so only the server, user name and password are tested.
-        GuncelleBaglanti.ConnectionString = "data source=" & txtvSunucu.Text & ";user ID=" & txtvkadi.Text & ";Password=" & txtvsifre.Text & ";"
+        GuncelleBaglanti.ConnectionString = (New SqlConnectionStringBuilder With {.DataSource = txtvSunucu.Text, .UserID = txtvkadi.Text, .Password = txtvsifre.Text}).ConnectionString
         Try
             GuncelleBaglanti.Open()
             GuncelleBaglanti.Close()
@@ -80,7 +81,7 @@ Partial Public Class sayim_ayar
         End If
         ' The server step has passed, so a failure now points to the database name or access
         ' rights.
-        GuncelleBaglanti.ConnectionString = "data source=" & txtvSunucu.Text & ";initial catalog=" & txtvtabani.Text & ";user ID=" & txtvkadi.Text & ";Password=" & txtvsifre.Text & ";"
+        GuncelleBaglanti.ConnectionString = baglanti
         Try
             GuncelleBaglanti.Open()
             GuncelleBaglanti.Close()
@@ -94,7 +95,7 @@ Partial Public Class sayim_ayar
         If GuncelleBaglanti.State = ConnectionState.Open Then
             GuncelleBaglanti.Close()
         End If
-        GuncelleBaglanti.ConnectionString = "data source=" & txtvSunucu.Text & ";initial catalog=" & txtvtabani.Text & ";user ID=" & txtvkadi.Text & ";Password=" & txtvsifre.Text & ";"
+        GuncelleBaglanti.ConnectionString = baglanti
         Try
             ' Uses * so the field names play no part; if this passes, the first query failed on a
             ' field name.
@@ -107,6 +108,7 @@ Partial Public Class sayim_ayar
             yenibak = 0
         Catch ex As Exception
             yenibak = 2
+            GuncelleBaglanti.Close()
             MsgBox("tablo adı yanlış yada kullanıcı yetkisi yok" & ex.Message)
             Exit Sub
         End Try

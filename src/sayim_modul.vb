@@ -193,83 +193,86 @@ Module sayim_modul
         Application.DoEvents()
         Dim cmd1 As New SqlCeCommand()
         cn1.Open()
-        cn1.CreateCommand()
+        Try
+            cn1.CreateCommand()
 
-        cmd1.Connection = cn1
-        If x_onlineCalis = True Then
-            cmd1.CommandText = "CREATE TABLE stok(" & _
-            "barkod nvarchar(" & (Int(x_bar_uz) + 1).ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
-            ",kodu nvarchar(" & (Int(x_adi_uz) + 1).ToString & ")" & _
-            ",fiyati nvarchar(" & (Int(x_f1_uz) + 1).ToString & ")" & _
-            "," & _
-            "adet nvarchar(" & (Int(x_adet_uz) + 1).ToString & ")" & _
-            ",fiyati2 nvarchar(" & (Int(x_f2_uz) + 1).ToString & ")" & _
-            "," & _
-            "fiyati3 nvarchar(" & (Int(x_f3_uz) + 1).ToString & ")" & _
-            "," & _
-            "article nvarchar(" & (Int(x_act_uz) + 1).ToString & ")" & ")"
-
-        Else
-            If sutunNoSutunBaslangic = 1 Then
+            cmd1.Connection = cn1
+            If x_onlineCalis = True Then
                 cmd1.CommandText = "CREATE TABLE stok(" & _
-                "barkod nvarchar(" & (giris_barkod_uzunluk + 1).ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
-                ",kodu nvarchar(" & (giris_kodu_uzunluk + 1).ToString & ")" & _
-                ",fiyati nvarchar(" & (giris_fiyat_uzunluk + 1).ToString & ")" & _
+                "barkod nvarchar(" & (Int(x_bar_uz) + 1).ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
+                ",kodu nvarchar(" & (Int(x_adi_uz) + 1).ToString & ")" & _
+                ",fiyati nvarchar(" & (Int(x_f1_uz) + 1).ToString & ")" & _
                 "," & _
-                "adet nvarchar(" & (giris_adet_uzunluk + 1).ToString & ")" & _
-                ",fiyati2 nvarchar(" & (girisFiyat2Uzunluk + 1).ToString & ")" & _
+                "adet nvarchar(" & (Int(x_adet_uz) + 1).ToString & ")" & _
+                ",fiyati2 nvarchar(" & (Int(x_f2_uz) + 1).ToString & ")" & _
                 "," & _
-                "fiyati3 nvarchar(" & (girisFiyat3Uzunluk + 1).ToString & ")" & _
+                "fiyati3 nvarchar(" & (Int(x_f3_uz) + 1).ToString & ")" & _
                 "," & _
-                "article nvarchar(" & (giris_article_uzunluk + 1).ToString & ")" & ")"
+                "article nvarchar(" & (Int(x_act_uz) + 1).ToString & ")" & ")"
 
             Else
-                Dim barkodsat As Integer
-                Dim adedsat As Integer
-                Dim fiyatisat As Integer
-                Dim fiyati2sat As Integer
-                Dim fiyati3sat As Integer
-                Dim kodusat As Integer
-                Dim articlesat As Integer
-                Dim ssatirlar(7) As Integer
-                ssatirlar(0) = giris_barkod_uzunluk + 1
-                ssatirlar(1) = giris_kodu_uzunluk + 1
-                ssatirlar(2) = giris_fiyat_uzunluk + 1
-                ssatirlar(3) = giris_adet_uzunluk + 1
-                ssatirlar(4) = girisFiyat2Uzunluk + 1
-                ssatirlar(5) = girisFiyat3Uzunluk + 1
-                ssatirlar(6) = giris_article_uzunluk + 1
-                barkodsat = ssatirlar(giris_barkod_sutun)
-                adedsat = ssatirlar(giris_adet_sutun)
-                fiyatisat = ssatirlar(giris_fiyat_sutun)
-                fiyati2sat = ssatirlar(girisFiyat2Sutun)
-                fiyati3sat = ssatirlar(girisFiyat3Sutun)
-                kodusat = ssatirlar(giris_kodu_sutun)
-                articlesat = ssatirlar(giris_article_sutun)
+                If sutunNoSutunBaslangic = 1 Then
+                    cmd1.CommandText = "CREATE TABLE stok(" & _
+                    "barkod nvarchar(" & (giris_barkod_uzunluk + 1).ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
+                    ",kodu nvarchar(" & (giris_kodu_uzunluk + 1).ToString & ")" & _
+                    ",fiyati nvarchar(" & (giris_fiyat_uzunluk + 1).ToString & ")" & _
+                    "," & _
+                    "adet nvarchar(" & (giris_adet_uzunluk + 1).ToString & ")" & _
+                    ",fiyati2 nvarchar(" & (girisFiyat2Uzunluk + 1).ToString & ")" & _
+                    "," & _
+                    "fiyati3 nvarchar(" & (girisFiyat3Uzunluk + 1).ToString & ")" & _
+                    "," & _
+                    "article nvarchar(" & (giris_article_uzunluk + 1).ToString & ")" & ")"
 
-                cmd1.CommandText = "CREATE TABLE stok(" & _
-                "barkod nvarchar(" & barkodsat.ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
-                ",kodu nvarchar(" & kodusat.ToString & ")" & _
-                ",fiyati nvarchar(" & fiyatisat.ToString & ")" & _
-                "," & _
-                "adet nvarchar(" & adedsat.ToString & ")" & _
-                ",fiyati2 nvarchar(" & fiyati2sat.ToString & ")" & _
-                "," & _
-                "fiyati3 nvarchar(" & fiyati3sat.ToString & ")" & _
-                "," & _
-                "article nvarchar(" & articlesat.ToString & ")" & ")"
+                Else
+                    Dim barkodsat As Integer
+                    Dim adedsat As Integer
+                    Dim fiyatisat As Integer
+                    Dim fiyati2sat As Integer
+                    Dim fiyati3sat As Integer
+                    Dim kodusat As Integer
+                    Dim articlesat As Integer
+                    Dim ssatirlar(7) As Integer
+                    ssatirlar(0) = giris_barkod_uzunluk + 1
+                    ssatirlar(1) = giris_kodu_uzunluk + 1
+                    ssatirlar(2) = giris_fiyat_uzunluk + 1
+                    ssatirlar(3) = giris_adet_uzunluk + 1
+                    ssatirlar(4) = girisFiyat2Uzunluk + 1
+                    ssatirlar(5) = girisFiyat3Uzunluk + 1
+                    ssatirlar(6) = giris_article_uzunluk + 1
+                    barkodsat = ssatirlar(giris_barkod_sutun)
+                    adedsat = ssatirlar(giris_adet_sutun)
+                    fiyatisat = ssatirlar(giris_fiyat_sutun)
+                    fiyati2sat = ssatirlar(girisFiyat2Sutun)
+                    fiyati3sat = ssatirlar(girisFiyat3Sutun)
+                    kodusat = ssatirlar(giris_kodu_sutun)
+                    articlesat = ssatirlar(giris_article_sutun)
 
+                    cmd1.CommandText = "CREATE TABLE stok(" & _
+                    "barkod nvarchar(" & barkodsat.ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
+                    ",kodu nvarchar(" & kodusat.ToString & ")" & _
+                    ",fiyati nvarchar(" & fiyatisat.ToString & ")" & _
+                    "," & _
+                    "adet nvarchar(" & adedsat.ToString & ")" & _
+                    ",fiyati2 nvarchar(" & fiyati2sat.ToString & ")" & _
+                    "," & _
+                    "fiyati3 nvarchar(" & fiyati3sat.ToString & ")" & _
+                    "," & _
+                    "article nvarchar(" & articlesat.ToString & ")" & ")"
+
+
+                End If
 
             End If
+            cmd1.ExecuteNonQuery()
 
-        End If
-        cmd1.ExecuteNonQuery()
-
-        cmd1.CommandText = "CREATE TABLE sevkiyat(barkod nvarchar(30), adet nvarchar(20),hazir nvarchar(20),eksik nvarchar(20))"
-        cmd1.ExecuteNonQuery()
-        cmd1.CommandText = "CREATE TABLE mal_kabul(barkod nvarchar(30), adet nvarchar(20),hazir nvarchar(20),eksik nvarchar(20))"
-        cmd1.ExecuteNonQuery()
-        cn1.Close()
+            cmd1.CommandText = "CREATE TABLE sevkiyat(barkod nvarchar(30), adet nvarchar(20),hazir nvarchar(20),eksik nvarchar(20))"
+            cmd1.ExecuteNonQuery()
+            cmd1.CommandText = "CREATE TABLE mal_kabul(barkod nvarchar(30), adet nvarchar(20),hazir nvarchar(20),eksik nvarchar(20))"
+            cmd1.ExecuteNonQuery()
+        Finally
+            cn1.Close()
+        End Try
 
 
     End Sub
@@ -312,7 +315,7 @@ Module sayim_modul
 
         Dim conn_str As String
         Dim baglan As Boolean
-        conn_str = "data source=" & x_sunucu & ";initial catalog=" & x_vt & ";user ID=" & x_kadi & ";Password=" & x_sifre & ";"
+        conn_str = (New SqlConnectionStringBuilder With {.DataSource = x_sunucu, .InitialCatalog = x_vt, .UserID = x_kadi, .Password = x_sifre}).ConnectionString
         Dim xtopkayit As Integer = 0
 
         Dim sql_select As String

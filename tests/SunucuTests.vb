@@ -63,6 +63,19 @@ Public Class SunucuTests
         Assert.StartsWith("Bağlanamadı ...", veriAlSonucBilgisi)
     End Sub
 
+    <Fact>
+    Sub LoadThatFailsIsToldAndTheWarningHidden()
+        ' The database file is kept (No) but does not open.
+        File.WriteAllText(veri_yolu, "not a database")
+        ayar_yaz()
+        Using f As New Form1, kutular As New Kutular(DialogResult.No)
+            f.Show()
+            f.Button2.PerformClick()
+            Assert.False(f.Uyari.Visible)
+            Assert.StartsWith("Veriler Alınamadı", kutular.Mesajlar.Last())
+        End Using
+    End Sub
+
     Private Function Kontrol() As List(Of String)
         Using f As New sayim_ayar, kutular As New Kutular()
             f.Show()

@@ -89,14 +89,17 @@ Public Class VeriAlTests
     End Sub
 
     <Fact>
-    Sub MissingInputFileOrDatabaseFolderIsRefused()
+    Sub CancelledOrMissingInputFileOrDatabaseFolderIsRefused()
         Ortam.YeniKlasor()
-        Using f As New Form1, kutular As New Kutular()
+        ' Cancel in the file dialog, which still holds the file chosen before.
+        File.WriteAllLines("stok.txt", {"8690000000017;ELMA"})
+        Using f As New Form1, kutular As New Kutular(DialogResult.Cancel)
             f.Show()
-            f.ofd.FileName = Path.GetFullPath("yok.txt")
+            f.ofd.FileName = Path.GetFullPath("stok.txt")
             f.Button2.PerformClick()
             Assert.Equal("Dosya bulunamadi", kutular.Mesajlar.Last())
         End Using
+        Assert.False(File.Exists(veri_yolu))
         Using kutular As New Kutular()
             Assert.False(veri_al("yok.txt", New Label))
             Assert.Equal("yok.txt dosyası bulunamadı...", kutular.Mesajlar.Last())

@@ -44,7 +44,13 @@ Friend Class Kutular
                 Else
                     Mesajlar.Add(f.Text)
                 End If
-                f.DialogResult = If(cevaplar.Count > 0, cevaplar.Dequeue(), DialogResult.OK)
+                Dim cevap As DialogResult = If(cevaplar.Count > 0, cevaplar.Dequeue(), DialogResult.OK)
+                ' A file dialog takes only its Open or Save button as OK.
+                If cevap = DialogResult.OK AndAlso f.AcceptButton IsNot Nothing Then
+                    f.AcceptButton.PerformClick()
+                Else
+                    f.DialogResult = cevap
+                End If
             End If
         Next
     End Sub
