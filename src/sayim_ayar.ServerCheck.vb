@@ -19,7 +19,6 @@ Partial Public Class sayim_ayar
         Dim baglanti As String
         baglanti = (New SqlConnectionStringBuilder With {.DataSource = txtvSunucu.Text, .InitialCatalog = txtvtabani.Text, .UserID = txtvkadi.Text, .Password = txtvsifre.Text}).ConnectionString
 
-        Dim yenibak As Integer = 0
         Dim yenisor As String
 
         ' An empty field box becomes the literal '' so the select list stays valid SQL. Barcode is
@@ -33,8 +32,7 @@ Partial Public Class sayim_ayar
                                     " " & IIf(txtvfiyat3.Text = "", "''", txtvfiyat3.Text) & " as fiyati3 from " & txtvtablo.Text & " where " & txtvbarkod.Text & "<>'' order by " & txtvbarkod.Text
 
 
-        Dim val As String = baglanti
-        GuncelleBaglanti = New SqlConnection(val)
+        GuncelleBaglanti = New SqlConnection(baglanti)
         GuncelleKomut = New SqlCommand(yenisor, GuncelleBaglanti)
         ' The adapter wraps GuncelleKomut, so later changes to its CommandText also change what
         ' Fill runs.
@@ -67,11 +65,7 @@ Partial Public Class sayim_ayar
         Try
             GuncelleBaglanti.Open()
             GuncelleBaglanti.Close()
-            yenibak = 0
         Catch ex As Exception
-            ' yenibak is 1 for a server or login failure, 2 for a database or table failure, and 0
-            ' after a passing step.
-            yenibak = 1
             MsgBox("Sunucu  , kullanıcı adı , şifre yanlış yada erişilemiyor" & ex.Message)
             Exit Sub
         End Try
@@ -85,9 +79,7 @@ Partial Public Class sayim_ayar
         Try
             GuncelleBaglanti.Open()
             GuncelleBaglanti.Close()
-            yenibak = 0
         Catch ex As Exception
-            yenibak = 2
             MsgBox("Veri tabanı adı yanlış yada kullanıcı yetkisi yok" & ex.Message)
             Exit Sub
         End Try
@@ -105,9 +97,7 @@ Partial Public Class sayim_ayar
             GuncelleKomut.ExecuteNonQuery()
             GuncelleAdap.Fill(GuncelleDT)
             GuncelleBaglanti.Close()
-            yenibak = 0
         Catch ex As Exception
-            yenibak = 2
             GuncelleBaglanti.Close()
             MsgBox("tablo adı yanlış yada kullanıcı yetkisi yok" & ex.Message)
             Exit Sub

@@ -316,7 +316,6 @@ Module sayim_modul
         Dim conn_str As String
         Dim baglan As Boolean
         conn_str = (New SqlConnectionStringBuilder With {.DataSource = x_sunucu, .InitialCatalog = x_vt, .UserID = x_kadi, .Password = x_sifre}).ConnectionString
-        Dim xtopkayit As Integer = 0
 
         Dim sql_select As String
 
@@ -328,7 +327,6 @@ Module sayim_modul
                        " " + IIf(x_fiyati2 = "", "''", x_fiyati2) + " as fiyati2 , " &
                        " " + IIf(x_fiyati3 = "", "''", x_fiyati3) + " as fiyati3 from " +
                        x_tablo + " where " + x_barkod + "<>'' order by " + x_barkod
-        Dim cnstr As String = conn_str
         Dim sc As New SqlClient.SqlConnection(conn_str)
         Dim cmdsql As New SqlClient.SqlCommand(sql_select, sc)
         baglan = False
@@ -641,7 +639,6 @@ CreateLocalDatabase()
         End If
 
         If kr = "," Then
-            myColumn = sender
             If InStr(myColumn.Text, ",") > 0 Then
                 sayisal_giris = True
             End If
