@@ -151,7 +151,7 @@ Module sayim_modul
         urunyokuyariver = False
         If uyariSesi = True Then
             Do
-                a = MsgBox("Hatalı Barkod.:" + Chr(13) + Chr(10) + brkd + Chr(13) + Chr(10) + "Devam etmek için YES e basınız ", MsgBoxStyle.DefaultButton2 Or _
+                a = MsgBox("Hatalı Barkod.:" + vbCrLf + brkd + vbCrLf + "Devam etmek için YES e basınız ", MsgBoxStyle.DefaultButton2 Or _
                 MsgBoxStyle.YesNo)
                 If a = MsgBoxResult.Yes Then
                     urunyokuyariver = False
@@ -164,7 +164,7 @@ Module sayim_modul
             Loop
         Else
             Do
-                a = System.Windows.Forms.MessageBox.Show("Hatalı Barkod.:" + Chr(13) + Chr(10) + brkd + Chr(13) + Chr(10) + "Listeye eklemek için YES iptal için CANCEL", "SYVIVO", _
+                a = System.Windows.Forms.MessageBox.Show("Hatalı Barkod.:" + vbCrLf + brkd + vbCrLf + "Listeye eklemek için YES iptal için CANCEL", "SYVIVO", _
                MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 If a = MsgBoxResult.Yes Then
                     urunyokuyariver = True
@@ -182,7 +182,7 @@ Module sayim_modul
 
     Public Sub urunlistedeyokuyariver(ByVal brkd As String)
         Do
-        Loop While System.Windows.Forms.MessageBox.Show("Hareket Dosyasında ilgili barkod YOK" + Chr(13) + Chr(10) + "Barkod.:" + Chr(13) + Chr(10) + brkd, "SYVIVO", _
+        Loop While System.Windows.Forms.MessageBox.Show("Hareket Dosyasında ilgili barkod YOK" + vbCrLf + "Barkod.:" + vbCrLf + brkd, "SYVIVO", _
         MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No
 
     End Sub
@@ -290,8 +290,8 @@ Module sayim_modul
                     CreateLocalDatabase()
                     TABLO_OLUSTUR()
                 Catch ex As Exception
-                    MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + Chr(13) _
-                    + Chr(10) + "Yol doğru olmayabilir..:" + "\" + veri_yolu + Chr(13) + Chr(10) + "Bellek yetersiz olabilir")
+                    MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + vbCrLf _
+                    + "Yol doğru olmayabilir..:" + "\" + veri_yolu + vbCrLf + "Bellek yetersiz olabilir")
                     Return False
                 End Try
             End If
@@ -300,8 +300,8 @@ Module sayim_modul
                 CreateLocalDatabase()
                 TABLO_OLUSTUR()
             Catch ex As Exception
-                MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + Chr(13) _
-                + Chr(10) + "Yol doğru olmayabilir..:" + "\" + veri_yolu + Chr(13) + Chr(10) + "Bellek yetersiz olabilir")
+                MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + vbCrLf _
+                + "Yol doğru olmayabilir..:" + "\" + veri_yolu + vbCrLf + "Bellek yetersiz olabilir")
                 Return False
             End Try
         End If
@@ -335,11 +335,11 @@ Module sayim_modul
             cmdsql.Connection = sc
             sc.Open()
             oReader = cmdsql.ExecuteReader
-            veriAlSonucBilgisi = veriAlSonucBilgisi + "Bağlandı" + Chr(13) & Chr(10)
+            veriAlSonucBilgisi = veriAlSonucBilgisi + "Bağlandı" + vbCrLf
             baglan = True
         Catch ex As Exception
 
-            veriAlSonucBilgisi = veriAlSonucBilgisi + "Bağlanamadı ..." + ex.Message + Chr(13) & Chr(10)
+            veriAlSonucBilgisi = veriAlSonucBilgisi + "Bağlanamadı ..." + ex.Message + vbCrLf
 
         End Try
         If baglan = True Then
@@ -362,7 +362,7 @@ Module sayim_modul
                                 cn.Close()
                                 cn.Open()
                             End If
-                            veriAlSonucBilgisi = veriAlSonucBilgisi + topkayit.ToString + " . satırda hatalı kayıt var.( Buyuk olasılıkla tekrar eden barkod (" + oReader.Item("barkod").ToString + "))" + Chr(13) & Chr(10)
+                            veriAlSonucBilgisi = veriAlSonucBilgisi + topkayit.ToString + " . satırda hatalı kayıt var.( Buyuk olasılıkla tekrar eden barkod (" + oReader.Item("barkod").ToString + "))" + vbCrLf
 
                         End Try
                         If topkayit Mod 50 = 0 Then
@@ -395,8 +395,8 @@ Module sayim_modul
                     CreateLocalDatabase()
                     TABLO_OLUSTUR()
                 Catch ex As Exception
-                    MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + Chr(13) _
-                    + Chr(10) + "Yol doğru olmayabilir..:" + "\" + veri_yolu + Chr(13) + Chr(10) + "Bellek yetersiz olabilir")
+                    MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + vbCrLf _
+                    + "Yol doğru olmayabilir..:" + "\" + veri_yolu + vbCrLf + "Bellek yetersiz olabilir")
                     Return False
                 End Try
             End If
@@ -405,8 +405,8 @@ Module sayim_modul
                 CreateLocalDatabase()
                 TABLO_OLUSTUR()
             Catch ex As Exception
-                MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + Chr(13) _
-                + Chr(10) + "Yol doğru olmayabilir..:" + "\" + veri_yolu + Chr(13) + Chr(10) + "Bellek yetersiz olabilir")
+                MsgBox("Veri Tabanı yaratılamadı. Sql ce yuklu olmayabilir. " + vbCrLf _
+                + "Yol doğru olmayabilir..:" + "\" + veri_yolu + vbCrLf + "Bellek yetersiz olabilir")
                 Return False
             End Try
         End If
@@ -584,10 +584,10 @@ Module sayim_modul
                                     cn.Close()
                                     cn.Open()
                                 End If
-                                veriAlSonucBilgisi = veriAlSonucBilgisi + sayac.ToString + " . satırda hatalı kayıt var.( Buyuk olasılıkla tekrar eden barkod (" + gelen_barkod + "))" + Chr(13) + Chr(10)
+                                veriAlSonucBilgisi = veriAlSonucBilgisi + sayac.ToString + " . satırda hatalı kayıt var.( Buyuk olasılıkla tekrar eden barkod (" + gelen_barkod + "))" + vbCrLf
                             End Try
                         Else
-                            veriAlSonucBilgisi = veriAlSonucBilgisi + sayac.ToString + " . satırda boş kayıt var." + Chr(13) + Chr(10)
+                            veriAlSonucBilgisi = veriAlSonucBilgisi + sayac.ToString + " . satırda boş kayıt var." + vbCrLf
                         End If
                         If sayac Mod 50 = 0 Then
                             uy_label.Text = "Veriler Aliniyor" + "     Alinan Kayit Sayisi.........:   " + sayac.ToString
@@ -632,7 +632,7 @@ CreateLocalDatabase()
     Public Function sayisal_giris(ByVal sender As Object, ByVal kr As Char) As Boolean
 
         Dim sKontol As String
-        sKontol = "1234567890,." & Chr(8)
+        sKontol = "1234567890,." & vbBack
         Dim myColumn As System.Windows.Forms.TextBox = sender
         If InStr(sKontol, kr) <= 0 Then
             sayisal_giris = True
