@@ -126,7 +126,7 @@ Partial Public Class sayim_ayar
         m_s_barkodHaneCikis = txtBarkodHaneCikis.Text
         m_s_miktarHaneCikis = txtMiktarHaneCikis.Text
         m_s_hazirHaneCikis = txtHazirHaneCikis.Text
-        m_s_eskikHaneCikis = txtEksikHaneCikis.Text
+        m_s_eksikHaneCikis = txtEksikHaneCikis.Text
         m_s_miktarCikis = chkMiktar.CheckState
         m_s_hazirCikis = chkHazir.CheckState
         m_s_eksikCikis = chkEksik.CheckState
@@ -298,7 +298,7 @@ Partial Public Class sayim_ayar
         txtBarkodHaneCikis.Text = m_s_barkodHaneCikis
         txtMiktarHaneCikis.Text = m_s_miktarHaneCikis
         txtHazirHaneCikis.Text = m_s_hazirHaneCikis
-        txtEksikHaneCikis.Text = m_s_eskikHaneCikis
+        txtEksikHaneCikis.Text = m_s_eksikHaneCikis
         ' Setting these check states fires the CheckStateChanged handlers, which enable or disable
         ' the matching width boxes. This happens only when the state actually changes.
         chkMiktar.CheckState = m_s_miktarCikis

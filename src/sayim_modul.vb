@@ -135,7 +135,7 @@ Module sayim_modul
     Public m_s_barkodHaneCikis As String = 13
     Public m_s_miktarHaneCikis As String = 0
     Public m_s_hazirHaneCikis As String = 0
-    Public m_s_eskikHaneCikis As String = 0
+    Public m_s_eksikHaneCikis As String = 0
     Public m_s_miktarCikis As String = 1
     Public m_s_hazirCikis As String = 1
     Public m_s_eksikCikis As String = 1
@@ -232,21 +232,21 @@ Module sayim_modul
                     Dim fiyati3sat As Integer
                     Dim kodusat As Integer
                     Dim articlesat As Integer
-                    Dim ssatirlar(7) As Integer
-                    ssatirlar(0) = giris_barkod_uzunluk + 1
-                    ssatirlar(1) = giris_kodu_uzunluk + 1
-                    ssatirlar(2) = giris_fiyat_uzunluk + 1
-                    ssatirlar(3) = giris_adet_uzunluk + 1
-                    ssatirlar(4) = girisFiyat2Uzunluk + 1
-                    ssatirlar(5) = girisFiyat3Uzunluk + 1
-                    ssatirlar(6) = giris_article_uzunluk + 1
-                    barkodsat = ssatirlar(giris_barkod_sutun)
-                    adedsat = ssatirlar(giris_adet_sutun)
-                    fiyatisat = ssatirlar(giris_fiyat_sutun)
-                    fiyati2sat = ssatirlar(girisFiyat2Sutun)
-                    fiyati3sat = ssatirlar(girisFiyat3Sutun)
-                    kodusat = ssatirlar(giris_kodu_sutun)
-                    articlesat = ssatirlar(giris_article_sutun)
+                    Dim sutunUzunluklari(7) As Integer
+                    sutunUzunluklari(0) = giris_barkod_uzunluk + 1
+                    sutunUzunluklari(1) = giris_kodu_uzunluk + 1
+                    sutunUzunluklari(2) = giris_fiyat_uzunluk + 1
+                    sutunUzunluklari(3) = giris_adet_uzunluk + 1
+                    sutunUzunluklari(4) = girisFiyat2Uzunluk + 1
+                    sutunUzunluklari(5) = girisFiyat3Uzunluk + 1
+                    sutunUzunluklari(6) = giris_article_uzunluk + 1
+                    barkodsat = sutunUzunluklari(giris_barkod_sutun)
+                    adedsat = sutunUzunluklari(giris_adet_sutun)
+                    fiyatisat = sutunUzunluklari(giris_fiyat_sutun)
+                    fiyati2sat = sutunUzunluklari(girisFiyat2Sutun)
+                    fiyati3sat = sutunUzunluklari(girisFiyat3Sutun)
+                    kodusat = sutunUzunluklari(giris_kodu_sutun)
+                    articlesat = sutunUzunluklari(giris_article_sutun)
 
                     cmd1.CommandText = "CREATE TABLE stok(" & _
                     "barkod nvarchar(" & barkodsat.ToString & ") " + IIf(primeryKey, "PRIMARY KEY", "") + _
@@ -439,7 +439,7 @@ Module sayim_modul
             Dim sutunBas3 As Integer
             Dim sutunBas4 As Integer
             Dim sutunBas5 As Integer
-            Dim sutunBas6 As Integer
+            Dim articlebasla As Integer
             Dim sutunBas As Integer
             Dim stream As StreamReader
 
@@ -473,17 +473,17 @@ Module sayim_modul
             adetbasla = giris_adet_sutun
             fiyati2başla = girisFiyat2Sutun
             fiyati3başla = girisFiyat3Sutun
-            sutunBas6 = giris_article_sutun
+            articlebasla = giris_article_sutun
             sutunBas = sutunNoSutunBaslangic
             Dim sayac As Integer = 0
-            Dim ssatirlar(7) As Integer
-            ssatirlar(0) = giris_barkod_uzunluk + 1
-            ssatirlar(1) = giris_kodu_uzunluk + 1
-            ssatirlar(2) = giris_fiyat_uzunluk + 1
-            ssatirlar(3) = giris_adet_uzunluk + 1
-            ssatirlar(4) = girisFiyat2Uzunluk + 1
-            ssatirlar(5) = girisFiyat3Uzunluk + 1
-            ssatirlar(6) = giris_article_uzunluk + 1
+            Dim sutunUzunluklari(7) As Integer
+            sutunUzunluklari(0) = giris_barkod_uzunluk + 1
+            sutunUzunluklari(1) = giris_kodu_uzunluk + 1
+            sutunUzunluklari(2) = giris_fiyat_uzunluk + 1
+            sutunUzunluklari(3) = giris_adet_uzunluk + 1
+            sutunUzunluklari(4) = girisFiyat2Uzunluk + 1
+            sutunUzunluklari(5) = girisFiyat3Uzunluk + 1
+            sutunUzunluklari(6) = giris_article_uzunluk + 1
 
             Try
                 While stream.Peek <> -1
@@ -511,7 +511,7 @@ Module sayim_modul
                                 sutunsrt(3) = IIf(Trim(Mid(satir, adetbasla, bosluksız_adet_uz)) = "", "0", Trim(Mid(satir, adetbasla, bosluksız_adet_uz)))
                                 sutunsrt(4) = IIf(Trim(Mid(satir, fiyati2başla, bosluksız_fiyati2_uz)) = "", "0", Trim(Mid(satir, fiyati2başla, bosluksız_fiyati2_uz)))
                                 sutunsrt(5) = IIf(Trim(Mid(satir, fiyati3başla, bosluksız_fiyati3_uz)) = "", "0", Trim(Mid(satir, fiyati3başla, bosluksız_fiyati3_uz)))
-                                sutunsrt(6) = IIf(Trim(Mid(satir, sutunBas6, bosluksız_article_uz)) = "", "0", Trim(Mid(satir, sutunBas6, bosluksız_article_uz)))
+                                sutunsrt(6) = IIf(Trim(Mid(satir, articlebasla, bosluksız_article_uz)) = "", "0", Trim(Mid(satir, articlebasla, bosluksız_article_uz)))
                             End If
 
                         Else
@@ -544,14 +544,14 @@ Module sayim_modul
                                     + sql_temizle(sutunsrt(barkodbasla)) + "','" + sql_temizle(sutunsrt(kodubasla)) + "','" _
                                     + sql_temizle(sutunsrt(fiyatibasla).Replace(",", ".")) + "','" + sql_temizle(sutunsrt(adetbasla)) _
                                     + "','" + sql_temizle(sutunsrt(fiyati2başla).Replace(",", ".")) + "','" + sql_temizle(sutunsrt(fiyati3başla).Replace(",", ".")) + _
-                                    "','" + sql_temizle(sutunsrt(sutunBas6).Replace(",", ".")) & "')"
+                                    "','" + sql_temizle(sutunsrt(articlebasla).Replace(",", ".")) & "')"
                             Else
-                                gelen_barkod = sql_temizle(Mid(sutunsrt(barkodbasla), 1, ssatirlar(barkodbasla)))
+                                gelen_barkod = sql_temizle(Mid(sutunsrt(barkodbasla), 1, sutunUzunluklari(barkodbasla)))
                                 cmd.CommandText = "INSERT INTO stok(barkod,kodu,fiyati,adet,fiyati2,fiyati3,article) VALUES('" _
-                                    + sql_temizle(Mid(sutunsrt(barkodbasla), 1, ssatirlar(barkodbasla))) + "','" + sql_temizle(Mid(sutunsrt(kodubasla), 1, ssatirlar(kodubasla))) + "','" _
-                                    + sql_temizle(Mid(sutunsrt(fiyatibasla).Replace(",", "."), 1, ssatirlar(fiyatibasla))) + "','" + sql_temizle(Mid(sutunsrt(adetbasla), 1, ssatirlar(adetbasla))) _
-                                    + "','" + sql_temizle(Mid(sutunsrt(fiyati2başla).Replace(",", "."), 1, ssatirlar(fiyati2başla))) + "','" + sql_temizle(Mid(sutunsrt(fiyati3başla).Replace(",", "."), 1, ssatirlar(fiyati3başla))) + _
-                                    "','" + sql_temizle(Mid(sutunsrt(sutunBas6).Replace(",", "."), 1, ssatirlar(sutunBas6))) & "')"
+                                    + sql_temizle(Mid(sutunsrt(barkodbasla), 1, sutunUzunluklari(barkodbasla))) + "','" + sql_temizle(Mid(sutunsrt(kodubasla), 1, sutunUzunluklari(kodubasla))) + "','" _
+                                    + sql_temizle(Mid(sutunsrt(fiyatibasla).Replace(",", "."), 1, sutunUzunluklari(fiyatibasla))) + "','" + sql_temizle(Mid(sutunsrt(adetbasla), 1, sutunUzunluklari(adetbasla))) _
+                                    + "','" + sql_temizle(Mid(sutunsrt(fiyati2başla).Replace(",", "."), 1, sutunUzunluklari(fiyati2başla))) + "','" + sql_temizle(Mid(sutunsrt(fiyati3başla).Replace(",", "."), 1, sutunUzunluklari(fiyati3başla))) + _
+                                    "','" + sql_temizle(Mid(sutunsrt(articlebasla).Replace(",", "."), 1, sutunUzunluklari(articlebasla))) & "')"
 
                             End If
                         Else
@@ -571,7 +571,7 @@ Module sayim_modul
                                    + sql_temizle(sutunsrt(barkodbasla)) + "','" + sql_temizle(sutunsrt(kodubasla)) + "','" _
                                    + sql_temizle(sutunsrt(fiyatibasla).Replace(",", ".")) + "','" + sql_temizle(sutunsrt(adetbasla)) _
                                    + "','" + sql_temizle(sutunsrt(fiyati2başla).Replace(",", ".")) + "','" + sql_temizle(sutunsrt(fiyati3başla).Replace(",", ".")) + _
-                                          "','" + sql_temizle(sutunsrt(sutunBas6).Replace(",", ".")) & "')"
+                                          "','" + sql_temizle(sutunsrt(articlebasla).Replace(",", ".")) & "')"
 
                             End If
 
@@ -708,7 +708,7 @@ CreateLocalDatabase()
                 m_s_barkodHaneCikis = Trim(sw.ReadLine)
                 m_s_miktarHaneCikis = Trim(sw.ReadLine)
                 m_s_hazirHaneCikis = Trim(sw.ReadLine)
-                m_s_eskikHaneCikis = Trim(sw.ReadLine)
+                m_s_eksikHaneCikis = Trim(sw.ReadLine)
                 m_s_miktarCikis = Trim(sw.ReadLine)
                 m_s_hazirCikis = Trim(sw.ReadLine)
                 m_s_eksikCikis = Trim(sw.ReadLine)
@@ -811,7 +811,7 @@ CreateLocalDatabase()
             sw.WriteLine(m_s_barkodHaneCikis)
             sw.WriteLine(m_s_miktarHaneCikis)
             sw.WriteLine(m_s_hazirHaneCikis)
-            sw.WriteLine(m_s_eskikHaneCikis)
+            sw.WriteLine(m_s_eksikHaneCikis)
             sw.WriteLine(m_s_miktarCikis)
             sw.WriteLine(m_s_hazirCikis)
             sw.WriteLine(m_s_eksikCikis)
@@ -915,7 +915,7 @@ CreateLocalDatabase()
         sw.WriteLine(m_s_barkodHaneCikis)
         sw.WriteLine(m_s_miktarHaneCikis)
         sw.WriteLine(m_s_hazirHaneCikis)
-        sw.WriteLine(m_s_eskikHaneCikis)
+        sw.WriteLine(m_s_eksikHaneCikis)
         sw.WriteLine(m_s_miktarCikis)
         sw.WriteLine(m_s_hazirCikis)
         sw.WriteLine(m_s_eksikCikis)
