@@ -613,8 +613,7 @@ Module sayim_modul
         cn.Close()
 
     End Function
-    Private Sub _
-CreateLocalDatabase()
+    Private Sub CreateLocalDatabase()
 
         ' Delete existing SDF file.
 

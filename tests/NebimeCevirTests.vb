@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Job 7: "Nebime Çevir", its file dialogs and message box answered by the test.
+' "Nebime Çevir", its file dialogs and message box answered by the test.
 Public Class NebimeCevirTests
     ' The dialogs open on the names given here, as an earlier conversion leaves them.
     Private Shared Function Cevir(ByVal satirlar As String(), ParamArray cevaplar As DialogResult()) As List(Of String)

@@ -3,7 +3,8 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports Mono.Data.Sqlite
 
-' Jobs 4 and 5 against the SQL Server stand-in, started on a free port with a database made here.
+' "Oluştur" from SQL Server and the settings' server check, against the SQL Server stand-in,
+' started on a free port with a database made here.
 Public Class SunucuTests
     Implements IDisposable
     Private ReadOnly sunucu As Process

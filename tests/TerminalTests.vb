@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Job 6: "Terminale Kopyala" through the rapi.dll stand-in, whose terminal storage is a folder.
+' "Terminale Kopyala" through the rapi.dll stand-in, whose terminal storage is a folder.
 Public Class TerminalTests
     Private Shared Function Kopyala(ByVal terminal As String) As Form1
         Environment.SetEnvironmentVariable("RAPI_TERMINAL_DIR", terminal)

@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Job 3: "Oluştur" from a text file into the terminal database, read back through tablo_al.
+' "Oluştur" from a text file into the terminal database, read back through tablo_al.
 Public Class VeriAlTests
     Private Shared Function Stok() As DataTable
         Dim tablo As New DataTable()
@@ -109,7 +109,7 @@ Public Class VeriAlTests
         End Using
     End Sub
 
-    ' Issue: the report dialog VerialSonuc, opened by "Oluştur" when a load left messages.
+    ' The report dialog VerialSonuc, opened by "Oluştur" when a load left messages.
     <Fact>
     Sub OlusturShowsTheRepeatedBarcodeInTheReportDialog()
         Ortam.YeniKlasor()
