@@ -1,11 +1,6 @@
 Partial Public Class sayim_ayar
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This part of the form only declares the controls. Each field stays Nothing until a control
-    ''' object is assigned to it, so any code that reads one before then throws
-    ''' NullReferenceException.
-    ''' </summary>
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     ''' <summary>
@@ -42,11 +37,6 @@ Partial Public Class sayim_ayar
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' TabPage3 is declared before TabPage2 here, but the tabs appear in the order of the
-    ''' TabControl's TabPages collection, not in declaration order. Moving these lines changes
-    ''' nothing on screen.
-    ''' </summary>
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents cbxhesaplanan As System.Windows.Forms.ComboBox
     Friend WithEvents fiyat_hesapla As System.Windows.Forms.CheckBox
