@@ -25,9 +25,9 @@ Namespace System.Data.SqlServerCe
         Public Property ConnectionString As String
 
         Friend Shared Function VeriKaynagi(ByVal connectionString As String) As String
-            Dim ayrac As New DbConnectionStringBuilder()
-            ayrac.ConnectionString = connectionString
-            Return CStr(ayrac("Data Source"))
+            Dim olusturucu As New DbConnectionStringBuilder()
+            olusturucu.ConnectionString = connectionString
+            Return CStr(olusturucu("Data Source"))
         End Function
 
         Public ReadOnly Property State As ConnectionState
@@ -38,10 +38,10 @@ Namespace System.Data.SqlServerCe
 
         ' Like the real engine, opening a database file that does not exist fails.
         Public Sub Open()
-            Dim ayrac As New SqliteConnectionStringBuilder()
-            ayrac.DataSource = VeriKaynagi(ConnectionString)
-            ayrac.FailIfMissing = True
-            Baglanti.ConnectionString = ayrac.ConnectionString
+            Dim olusturucu As New SqliteConnectionStringBuilder()
+            olusturucu.DataSource = VeriKaynagi(ConnectionString)
+            olusturucu.FailIfMissing = True
+            Baglanti.ConnectionString = olusturucu.ConnectionString
             Baglanti.Open()
         End Sub
 
